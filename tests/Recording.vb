@@ -1,0 +1,51 @@
+''' <summary>Reads back what the sound device stand-in (stubs/sound-card) recorded.</summary>
+Module Recording
+    Const Rate As Integer = 384000
+
+    ''' <summary>Where the recording stands now, on a sample boundary.</summary>
+    Function Mark() As Long
+        Return New FileInfo(Environment.GetEnvironmentVariable("SOUND_CARD_RECORDING")).Length And Not 1L
+    End Function
+
+    ''' <summary>
+    ''' The first stretch of sound recorded since mark: from the first loud sample to the last one
+    ''' before 2 milliseconds of quiet. Empty when nothing sounded.
+    ''' </summary>
+    Function FirstStretch(ByVal mark As Long) As Short()
+        Dim bytes As Byte()
+        Using file As New FileStream(Environment.GetEnvironmentVariable("SOUND_CARD_RECORDING"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            file.Position = mark
+            bytes = New Byte(CInt(file.Length - mark) - 1) {}
+            file.Read(bytes, 0, bytes.Length)
+        End Using
+        Dim samples(bytes.Length \ 2 - 1) As Short
+        Buffer.BlockCopy(bytes, 0, samples, 0, samples.Length * 2)
+        Dim first As Integer = -1, last As Integer = -1
+        For i As Integer = 0 To samples.Length - 1
+            If Math.Abs(CInt(samples(i))) > 100 Then
+                If first < 0 Then first = i
+                If last >= 0 AndAlso i - last > Rate \ 500 Then Exit For
+                last = i
+            End If
+        Next
+        If first < 0 Then Return New Short() {}
+        Return samples.Skip(first).Take(last - first + 1).ToArray()
+    End Function
+
+    ''' <summary>Frequency in hertz, from the first and last of the stretch's zero crossings.</summary>
+    Function Frequency(ByVal stretch As Short()) As Double
+        Dim crossings As New List(Of Integer)
+        For i As Integer = 1 To stretch.Length - 1
+            If (stretch(i - 1) < 0) <> (stretch(i) < 0) Then crossings.Add(i)
+        Next
+        Return (crossings.Count - 1) / 2 * Rate / (crossings.Last() - crossings.First())
+    End Function
+
+    Function Seconds(ByVal stretch As Short()) As Double
+        Return stretch.Length / Rate
+    End Function
+
+    Function Peak(ByVal stretch As Short()) As Integer
+        Return stretch.Max(Function(sample) Math.Abs(CInt(sample)))
+    End Function
+End Module
