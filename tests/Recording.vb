@@ -1,10 +1,11 @@
 ''' <summary>Reads back what the sound device stand-in (stubs/sound-card) recorded.</summary>
 Module Recording
     Const Rate As Integer = 384000
+    ReadOnly Path As String = Environment.GetEnvironmentVariable("SOUND_CARD_RECORDING")
 
     ''' <summary>Where the recording stands now, on a sample boundary.</summary>
     Function Mark() As Long
-        Return New FileInfo(Environment.GetEnvironmentVariable("SOUND_CARD_RECORDING")).Length And Not 1L
+        Return New FileInfo(Path).Length And Not 1L
     End Function
 
     ''' <summary>
@@ -13,7 +14,7 @@ Module Recording
     ''' </summary>
     Function FirstStretch(ByVal mark As Long) As Short()
         Dim bytes As Byte()
-        Using file As New FileStream(Environment.GetEnvironmentVariable("SOUND_CARD_RECORDING"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+        Using file As New FileStream(Path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             file.Position = mark
             bytes = New Byte(CInt(file.Length - mark) - 1) {}
             file.Read(bytes, 0, bytes.Length)
