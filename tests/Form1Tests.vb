@@ -10,11 +10,10 @@ Public Class Form1Tests
         form.Show()
     End Sub
 
-    ''' <summary>Stops any sound and lets its last half second pass before the next test measures.</summary>
+    ''' <summary>Stops any sound; Press lets its last half second pass before the next test measures.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Press("Button2")
         form.Dispose()
-        Threading.Thread.Sleep(1000)
     End Sub
 
     ''' <summary>Types the texts into the named fields, clicks the button as a user does, and lets it sound.</summary>
