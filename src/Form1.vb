@@ -1,8 +1,10 @@
 Public Class Form1
     Private Sub Generate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles generate.Click
-        ' Arguments go amplitude, frequency, duration, unlike the on-screen order. CInt throws if
-        ' a box is empty or not numeric, and rounds fractions, so "2.5" becomes 2.
-        Beep.c(CInt(ampl.Text), CInt(freq.Text), CInt(dur.Text))
+        ' Arguments go amplitude, frequency, duration, unlike the on-screen order. A box that is
+        ' empty or not numeric plays nothing; CInt rounds fractions, so "2.5" becomes 2.
+        If IsNumeric(ampl.Text) AndAlso IsNumeric(freq.Text) AndAlso IsNumeric(dur.Text) Then
+            Beep.c(CInt(ampl.Text), CInt(freq.Text), CInt(dur.Text))
+        End If
     End Sub
 
     ''' <summary>

@@ -79,7 +79,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Generate_with_an_empty_field_throws()
-        Assert.Throws(Of InvalidCastException)(Sub() Press("generate", "dur", "1000", "freq", "", "ampl", "50"))
+    Public Sub Generate_with_an_empty_field_plays_nothing()
+        Assert.Empty(FirstStretch(Press("generate", "dur", "1000", "freq", "", "ampl", "50")))
     End Sub
 End Class
