@@ -33,13 +33,24 @@ Module Recording
         Return samples.Skip(first).Take(last - first + 1).ToArray()
     End Function
 
-    ''' <summary>Frequency in hertz, from the first and last of the stretch's zero crossings.</summary>
+    ''' <summary>
+    ''' Frequency in hertz, from the usual spacing of the stretch's zero crossings. Spacings far from
+    ''' the median are left out: Mono's looping jumps back to the recording's start before its end,
+    ''' and a dropout of the device leaves a long one.
+    ''' </summary>
     Function Frequency(ByVal stretch As Short()) As Double
-        Dim crossings As New List(Of Integer)
+        Dim spacings As New List(Of Integer)
+        Dim last As Integer = -1
         For i As Integer = 1 To stretch.Length - 1
-            If (stretch(i - 1) < 0) <> (stretch(i) < 0) Then crossings.Add(i)
+            If (stretch(i - 1) < 0) <> (stretch(i) < 0) Then
+                If last >= 0 Then spacings.Add(i - last)
+                last = i
+            End If
         Next
-        Return (crossings.Count - 1) / 2 * Rate / (crossings.Last() - crossings.First())
+        spacings.Sort()
+        Dim median As Integer = spacings(spacings.Count \ 2)
+        Dim usual As Integer() = spacings.Where(Function(n) n > median \ 2 AndAlso n < median * 3 \ 2).ToArray()
+        Return usual.Length / 2 * Rate / usual.Sum()
     End Function
 
     Function Seconds(ByVal stretch As Short()) As Double
