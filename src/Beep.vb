@@ -4,7 +4,7 @@ Public Class Beep
     ''' recordings' 384 kHz rate. Amplitude is a percentage of full scale: 0 is silence, 100 the
     ''' loudest clean tone, and above 100 the wave clips.
     ''' </summary>
-    Public Shared Sub c(ByVal amplitude As Integer, ByVal frequency As Integer, ByVal duration As Integer)
+    Public Shared Sub Play(ByVal amplitude As Integer, ByVal frequency As Integer, ByVal duration As Integer)
         Const rate As Integer = 384000
         Dim samples As Integer = CInt(CLng(rate) * duration \ 1000)
         Dim wave As New System.IO.MemoryStream()

@@ -3,7 +3,7 @@ Public Class Form1
         ' Arguments go amplitude, frequency, duration, unlike the on-screen order. A box that is
         ' empty or not numeric plays nothing; CInt rounds fractions, so "2.5" becomes 2.
         If IsNumeric(ampl.Text) AndAlso IsNumeric(freq.Text) AndAlso IsNumeric(dur.Text) Then
-            Beep.c(CInt(ampl.Text), CInt(freq.Text), CInt(dur.Text))
+            Beep.Play(CInt(ampl.Text), CInt(freq.Text), CInt(dur.Text))
         End If
     End Sub
 
